@@ -109,7 +109,7 @@ Public Class CYKTable
         Next
 
 
-        y1 += 40
+        y1 += sHeight
         x1 = 60
 
         ' Row i2 has str.Length - i2 cells, one per starting position.
@@ -133,8 +133,8 @@ Public Class CYKTable
 
         Next
 
-        ' The top cell covers the whole string.
-        If fin(0, strarr - 1) <> PARTII.start_variable Then
+        ' The top cell covers the whole string and may hold several variables, or none.
+        If InStr(fin(0, strarr - 1), PARTII.start_variable) = 0 Then
             wrong.Visible = True
         Else
             right.Visible = True

@@ -31,7 +31,12 @@ Public Class PARTII
     Public not_used_alphabet() As String = {}   'store the unused alphabet
 
     Private Sub DocButton(sender As Object, e As EventArgs) Handles btnBack.Click
-        Process.Start("https://grammar-tool.example/documentation/")
+        ' Mono on Linux does not hand a URL to the desktop's opener by itself, so xdg-open gets it.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", "https://grammar-tool.example/documentation/")
+        Else
+            Process.Start("https://grammar-tool.example/documentation/")
+        End If
     End Sub
 
     Private Sub Submit_Click(sender As Object, e As EventArgs) Handles btnEnter.Click   'take input from user
@@ -217,25 +222,25 @@ Public Class PARTII
     ''' hold only variables.
     ''' </summary>
     Public Sub startChomsky()
-        ' Gives number_of_epsilon + 1 slots, filled from index 0 by searchEpsilon. A search that
-        ' finds more rows holding ε than that throws.
-        ReDim variable_with_epsilon(number_of_epsilon)
         displayRules("lblStep1")
-        MessageBox.Show(lblStep1.ToString, "Step 1: Original CF Grammar")
+        MessageBox.Show(lblStep1.Text, "Step 1: Original CF Grammar")
         ' removeEpsilon sets epsilon_exist when dropping a nullable variable empties a one-symbol
         ' body, because that makes the row's variable nullable too, so the search runs again. If
         ' epsilon_exist is False on entry, no ε step runs.
         While (epsilon_exist = True)
+            ' Each pass starts from an empty list with a slot for every row, since the rows never
+            ' outnumber the rules plus the start row. searchEpsilon fills it from index 0.
+            ReDim variable_with_epsilon(rule_number)
             searchEpsilon()
             removeEpsilon()
         End While
         epsilon_exist = False
         displayRules("lblStep2")
-        MessageBox.Show(lblStep2.ToString, "Step2: remove epsilon")
+        MessageBox.Show(lblStep2.Text, "Step2: remove epsilon")
 
         remove_unit_production()
         displayRules("lblStep3")
-        MessageBox.Show(lblStep3.ToString, "Step3: remove unit production")
+        MessageBox.Show(lblStep3.Text, "Step3: remove unit production")
 
         convertToUpper()
 
@@ -245,7 +250,7 @@ Public Class PARTII
 
 
         displayRules("lblStep5")
-        MessageBox.Show(lblStep5.ToString, "Step4: Final Chomsky Form")
+        MessageBox.Show(lblStep5.Text, "Step4: Final Chomsky Form")
         btnPhase2.Visible = True
     End Sub
 
