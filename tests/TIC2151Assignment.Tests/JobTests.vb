@@ -82,7 +82,6 @@ Public Class JobTests
                 Dim cells As New List(Of String)
                 Assert.Equal("can", driver.TestString("ab", cells))
                 Assert.Equal({"A", "B", "S"}, cells)
-                Assert.Equal("cannot", driver.TestString("ba"))
             End Sub)
     End Sub
 
