@@ -59,7 +59,7 @@ Public Class RuleInsertion
                     'Let's go search from the beginning of the linked list
                     tempRow = PARTII.head_node
                     Do Until tempRow Is Nothing
-                        If chMajor = tempRow.info And PARTII.head_node.child IsNot Nothing Then
+                        If chMajor = tempRow.info And tempRow.child IsNot Nothing Then
                             MessageBox.Show("Rule for variable " & chMajor & " already exist.", "Expected valid rule", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Exit Sub
                         End If

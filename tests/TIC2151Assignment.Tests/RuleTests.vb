@@ -25,6 +25,7 @@ Public Class RuleTests
     <InlineData("S=>", "S=>", "complete rule needed: Rule is incomplete.")>
     <InlineData("S=>Ab", "S=>", "Please type in correct rule: Rule not valid.")>
     <InlineData("S=>A;S=>a", "S=>a", "Expected valid rule: Rule for variable S already exist.")>
+    <InlineData("A=>a;A=>aA", "A=>aA", "Expected valid rule: Rule for variable A already exist.")>
     Public Sub EnterRules_RefusesBadRules(rules As String, leftInBox As String, message As String)
         FormDriver.Run(
             Sub(driver)
