@@ -43,7 +43,9 @@ Public Class CYKTable
 
                         For k As Integer = 0 To secondVal.Length - 1
                             temp = firstVal(j) & secondVal(k)
-                            fin(inX, inY) &= checkVal(temp)
+                            For Each head As Char In checkVal(temp)
+                                If InStr(fin(inX, inY), head) = 0 Then fin(inX, inY) &= head
+                            Next
                         Next
 
                     Next

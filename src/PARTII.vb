@@ -20,9 +20,9 @@ Public Class PARTII
     Public epsilon_exist As Boolean = False   'mark the epsilon exist in the rules
     Public node_exist As Boolean = False  'Cehck the same node repeat or exist
     ''' <summary>
-    ''' Also the loop counter of the For loops in Submit_Click, so when convertToUpper first reads
-    ''' not_used_variable(a) it holds the last bound those loops reached, not 0. With V = S,A and Σ
-    ''' = a,b,c it is 3. convertToUpper and convertCNF both advance it once per new variable.
+    ''' Also the loop counter of the For loops in Submit_Click, which sets it back to 0 once they
+    ''' are done, so convertToUpper starts at not_used_variable(0). convertToUpper and convertCNF
+    ''' both advance it once per new variable.
     ''' </summary>
     Public a As Integer = 0   'count
     Public capital_letters() As String = {"A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"}  'store the capital letters
@@ -40,14 +40,14 @@ Public Class PARTII
     End Sub
 
     Private Sub Submit_Click(sender As Object, e As EventArgs) Handles btnEnter.Click   'take input from user
-        If (text_box_variable.Text = String.Empty Or text_box_alphabet.Text = String.Empty Or text_box_start_variable.Text = String.Empty) Then
+        If (text_box_variable.Text = String.Empty Or text_box_alphabet.Text = String.Empty Or text_box_start_variable.Text = String.Empty Or numRules.Text = String.Empty) Then
             MessageBox.Show("Please enter all the details before conversion.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             variable = text_box_variable.Text
             alphabet = text_box_alphabet.Text
             start_variable = text_box_start_variable.Text
-            ' Convert.ToInt32 throws on an empty or non-numeric rule count, and the empty-field
-            ' check above does not cover this box.
+            ' Convert.ToInt32 throws on a non-numeric rule count. An empty one is refused by the
+            ' check above.
             rule_number = Convert.ToInt32(numRules.Text)
             ' Items are comma-separated with no spaces. "S, A" yields " A", which fails the
             ' one-letter check below. The V and S boxes force upper case and the Σ box forces
@@ -161,6 +161,7 @@ Public Class PARTII
             End If
 
             'store the unused variable.
+            a = 0
             Dim b As Integer = 0
             Dim total_not_used_variable As Integer = 26
             total_not_used_variable = total_not_used_variable - variable_list.Length
@@ -345,6 +346,7 @@ Public Class PARTII
 
                                 ' The copy is skipped when an identical body is already in the
                                 ' row.
+                                node_exist = False
                                 While locate_same_node.child IsNot Nothing
                                     locate_same_node = locate_same_node.child
                                     If locate_same_node.info = displayInfo Then

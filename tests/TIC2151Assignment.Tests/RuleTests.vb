@@ -3,6 +3,7 @@ Public Class RuleTests
 
     <Theory>
     <InlineData("", "a", "S", "1", "Error: Please enter all the details before conversion.")>
+    <InlineData("S", "a", "S", "", "Error: Please enter all the details before conversion.")>
     <InlineData("S,S", "a", "S", "1", "Error: Variable,V has repeat values, please fix it.")>
     <InlineData("S,AB", "a", "S", "1", "Error: Your Variable,V is not valid")>
     <InlineData("S,1", "a", "S", "1", "Error: Your Variable,V is not valid")>
@@ -54,6 +55,7 @@ Public Class RuleTests
     <Theory>
     <InlineData("S,A,B", "a,b", "3", "S=>ABA;A=>aA|ε;B=>bB|ε", "aba")>
     <InlineData("S,A,B,C,X", "a", "5", "S=>AB|C;A=>X;B=>X;C=>X;X=>a|ε", "aa")>
+    <InlineData("S,A,B", "a,b", "3", "S=>aAAb;A=>B|a;B=>b|ε", "ab")>
     Public Sub CnfConversion_RemovesEpsilonOverASecondPass(variables As String, alphabet As String, count As String, rules As String, input As String)
         FormDriver.Run(
             Sub(driver)
