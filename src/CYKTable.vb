@@ -5,16 +5,16 @@ Public Class CYKTable
     ''' and filtered before this instance exists.
     ''' </summary>
     Dim str() As Char = PHASE2STRINGINSERTION.stringhere.Text
-    Dim strarr As Integer = PHASE2STRINGINSERTION.stringhere.Text.Length()
+    Dim strLength As Integer = PHASE2STRINGINSERTION.stringhere.Text.Length()
     ''' <summary>
     ''' fin(x, y) holds the variables that derive the substring starting at x with length y + 1, one
     ''' letter per variable.
     ''' </summary>
-    Dim fin(strarr, strarr) As String
+    Dim fin(strLength, strLength) As String
 
     ''' <summary>
-    ''' Row inY can only be built after rows 0 to inY - 1, which the row-by-row loop in Form2_Load
-    ''' guarantees.
+    ''' Row inY can only be built after rows 0 to inY - 1, which the row-by-row loop in
+    ''' CYKTable_Load guarantees.
     ''' </summary>
     Sub make_table(ByVal inX As Integer, ByVal inY As Integer)
 
@@ -86,7 +86,7 @@ Public Class CYKTable
         Return result
     End Function
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CYKTable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         CenterToScreen()
 
@@ -136,7 +136,7 @@ Public Class CYKTable
         Next
 
         ' The top cell covers the whole string and may hold several variables, or none.
-        If InStr(fin(0, strarr - 1), PARTII.start_variable) = 0 Then
+        If InStr(fin(0, strLength - 1), PARTII.start_variable) = 0 Then
             wrong.Visible = True
         Else
             right.Visible = True

@@ -48,7 +48,7 @@ Partial Class PARTII
         Me.lblA1 = New System.Windows.Forms.Label()
         Me.lblV1 = New System.Windows.Forms.Label()
         Me.lblTitle = New System.Windows.Forms.Label()
-        Me.btnBack = New System.Windows.Forms.Button()
+        Me.btnDocumentation = New System.Windows.Forms.Button()
         Me.btnPhase2 = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
@@ -368,15 +368,15 @@ Partial Class PARTII
         Me.lblTitle.TabIndex = 1
         Me.lblTitle.Text = "PHASE 1 - CFG && CNF CONVERSION"
         '
-        'btnBack
+        'btnDocumentation
         '
-        Me.btnBack.Location = New System.Drawing.Point(32, 361)
-        Me.btnBack.Margin = New System.Windows.Forms.Padding(2)
-        Me.btnBack.Name = "btnBack"
-        Me.btnBack.Size = New System.Drawing.Size(112, 30)
-        Me.btnBack.TabIndex = 2
-        Me.btnBack.Text = "Documentation"
-        Me.btnBack.UseVisualStyleBackColor = True
+        Me.btnDocumentation.Location = New System.Drawing.Point(32, 361)
+        Me.btnDocumentation.Margin = New System.Windows.Forms.Padding(2)
+        Me.btnDocumentation.Name = "btnDocumentation"
+        Me.btnDocumentation.Size = New System.Drawing.Size(112, 30)
+        Me.btnDocumentation.TabIndex = 2
+        Me.btnDocumentation.Text = "Documentation"
+        Me.btnDocumentation.UseVisualStyleBackColor = True
         '
         'btnPhase2
         '
@@ -457,7 +457,7 @@ Partial Class PARTII
         Me.Controls.Add(Me.btnPhase2)
         Me.Controls.Add(Me.text_box_start_variable)
         Me.Controls.Add(Me.lblR1)
-        Me.Controls.Add(Me.btnBack)
+        Me.Controls.Add(Me.btnDocumentation)
         Me.Controls.Add(Me.Panel22)
         Me.Controls.Add(Me.text_box_alphabet)
         Me.Controls.Add(Me.lblS1)
@@ -493,7 +493,7 @@ Partial Class PARTII
     Friend WithEvents lblStep1 As Label
     Friend WithEvents lbl1 As Label
     Friend WithEvents lbl2 As Label
-    Friend WithEvents btnBack As Button
+    Friend WithEvents btnDocumentation As Button
     Friend WithEvents lblStep2 As Label
     Friend WithEvents lblStep3 As Label
     Friend WithEvents Label2 As Label

@@ -30,7 +30,7 @@ Public Class PARTII
     Public not_used_variable() As String = {}  'store the unused variable
     Public not_used_alphabet() As String = {}   'store the unused alphabet
 
-    Private Sub DocButton(sender As Object, e As EventArgs) Handles btnBack.Click
+    Private Sub DocButton(sender As Object, e As EventArgs) Handles btnDocumentation.Click
         ' Mono on Linux does not hand a URL to the desktop's opener by itself, so xdg-open gets it.
         If Environment.OSVersion.Platform = PlatformID.Unix Then
             Process.Start("xdg-open", "https://grammar-tool.example/documentation/")
@@ -512,16 +512,16 @@ Public Class PARTII
                                 temp_old_node2 = temp_old_node
                                 While temp_old_node2.child IsNot Nothing
                                     temp_old_node2 = temp_old_node2.child
-                                    Dim temp_old_node3 = temp_old_node2.info.ToCharArray
-                                    If temp_old_node3.Length > 1 Then
-                                        For replace As Integer = 0 To temp_old_node3.Length - 1
-                                            If temp_old_node3(replace) = current_node_char(index) Then
+                                    Dim temp_old_node2_char = temp_old_node2.info.ToCharArray
+                                    If temp_old_node2_char.Length > 1 Then
+                                        For replace As Integer = 0 To temp_old_node2_char.Length - 1
+                                            If temp_old_node2_char(replace) = current_node_char(index) Then
                                                 create_rule = ""
-                                                For charRule As Integer = 0 To temp_old_node3.Length - 1
-                                                    If temp_old_node3(replace) = temp_old_node3(charRule) Then
+                                                For charRule As Integer = 0 To temp_old_node2_char.Length - 1
+                                                    If temp_old_node2_char(replace) = temp_old_node2_char(charRule) Then
                                                         create_rule = create_rule + not_used_variable(a)
                                                     Else
-                                                        create_rule = create_rule + temp_old_node3(charRule)
+                                                        create_rule = create_rule + temp_old_node2_char(charRule)
                                                     End If
                                                 Next
                                                 temp_old_node2.info = create_rule
@@ -784,7 +784,7 @@ Public Class PARTII
 
     End Sub
 
-    Private Sub Panel2_Paint(sender As Object, e As PaintEventArgs) Handles Panel22.Paint
+    Private Sub Panel22_Paint(sender As Object, e As PaintEventArgs) Handles Panel22.Paint
 
     End Sub
 

@@ -99,7 +99,7 @@ Public Class JobTests
             FormDriver.Run(
                 Sub(driver)
                     FormDriver.Forms.PARTII.Show()
-                    FormDriver.Forms.PARTII.btnBack.PerformClick()
+                    FormDriver.Forms.PARTII.btnDocumentation.PerformClick()
                 End Sub)
             Dim waited = 0
             While Not IO.File.Exists(opened) AndAlso waited < 10000
