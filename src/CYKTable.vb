@@ -93,9 +93,6 @@ Public Class CYKTable
         Dim sWidth As Integer = 60
         Dim sHeight As Integer = 60
 
-        Dim x As Integer = 60
-        Dim y As Integer = 60
-
         Dim x1 As Integer = 60
         Dim y1 As Integer = 80
         Dim count As Integer = 20

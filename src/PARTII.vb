@@ -75,8 +75,7 @@ Public Class PARTII
             For a = 0 To variable_list.Length - 1
                 Dim check_variable As Boolean = False
                 Dim temp_variable As String = variable_list(a)
-                Dim temp_variable_char As Char() = temp_variable.ToCharArray
-                If temp_variable_char.Length > 1 Or temp_variable_char.Length = 0 Then
+                If temp_variable.Length > 1 Or temp_variable.Length = 0 Then
                     MessageBox.Show("Your Variable,V is not valid", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return
                 End If
@@ -114,12 +113,11 @@ Public Class PARTII
             For index As Integer = 0 To alphabet_list.Length - 1
                 Dim check_alphabet As Boolean = False
                 Dim temp_alphabet As String = alphabet_list(index)
-                Dim temp_alphabet_char As Char() = temp_alphabet.ToCharArray
-                If temp_alphabet_char.Length > 1 Or temp_alphabet_char.Length = 0 Then
+                If temp_alphabet.Length > 1 Or temp_alphabet.Length = 0 Then
                     MessageBox.Show("Please enter valid Alphabet,Σ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return
                 End If
-                If (temp_alphabet_char.Length = 1) Then
+                If (temp_alphabet.Length = 1) Then
                     ' A single non-letter is accepted as a terminal and only counted. A single
                     ' letter has to be one of a-z.
                     If (Char.IsLetter(alphabet_list(index))) Then
@@ -142,10 +140,9 @@ Public Class PARTII
             Next
 
             'check whether start variable is valid or not
-            Dim temp_start_variable = New String(start_variable.ToCharArray())
             ' An empty start variable was rejected above, so only a length over one is checked
             ' here.
-            If (temp_start_variable.Length > 1) Then
+            If (start_variable.Length > 1) Then
                 MessageBox.Show("Start Variable has only one letter!.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If
@@ -447,13 +444,7 @@ Public Class PARTII
 
         current_row = head_node
 
-        Dim new_node As Node = head_node
-
-        Dim temp_pointer As Node = head_node
-
         Dim create_rule As String
-
-        Dim pointer_exist As Boolean = False
 
         While current_row IsNot Nothing
 
@@ -471,8 +462,6 @@ Public Class PARTII
                         If current_node_char(index) <> Char.ToUpper(current_node_char(index)) Or Not Char.IsLetter(current_node_char(index)) Then
                             check_upper_letter = True
 
-                            temp_pointer = head_node
-
                             Dim temp_old_node As Node = head_node
 
                             While temp_old_node.pnext IsNot Nothing
@@ -487,8 +476,6 @@ Public Class PARTII
 
                             temp_old_node = temp_old_node.pnext
 
-                            temp_pointer = temp_old_node
-
                             ' not_used_variable has 26 minus the variable count entries; once a
                             ' reaches that length this index throws.
                             temp_old_node.info = not_used_variable(a)
@@ -500,8 +487,6 @@ Public Class PARTII
                             temp_old_node2 = temp_old_node2.child
 
                             temp_old_node2.info = current_node_char(index)
-
-                            temp_pointer = head_node
 
                             temp_old_node = head_node
 
@@ -532,8 +517,6 @@ Public Class PARTII
                                 End While
                                 temp_old_node = temp_old_node.pnext
                             End While
-
-                            temp_pointer = head_node
 
                             temp_old_node = head_node
 

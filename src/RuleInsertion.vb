@@ -96,10 +96,8 @@ Public Class RuleInsertion
 
                         Next
                     Else
-                        Dim pcount As Integer = 1
                         Do Until PARTII.current_node.pnext Is Nothing
                             PARTII.current_node = PARTII.current_node.pnext
-                            pcount = pcount + 1
                         Loop
                         PARTII.current_node.pnext = New Node
                         PARTII.current_node = PARTII.current_node.pnext
