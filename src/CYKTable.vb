@@ -104,7 +104,7 @@ Public Class CYKTable
             lblLabel.Location = New System.Drawing.Point(x1, y1)
             lblLabel.Text = str(i)
             Me.Controls.Add(lblLabel)
-            x1 += 60
+            x1 += sWidth
         Next
 
 
@@ -122,7 +122,7 @@ Public Class CYKTable
                 textbx.BackColor = Color.White
                 textbx.Enabled = False
                 Me.Controls.Add(textbx)
-                x1 += 60
+                x1 += sWidth
 
             Next
 

@@ -160,7 +160,7 @@ Public Class PARTII
             'store the unused variable.
             a = 0
             Dim b As Integer = 0
-            Dim total_not_used_variable As Integer = 26
+            Dim total_not_used_variable As Integer = capital_letters.Length
             total_not_used_variable = total_not_used_variable - variable_list.Length
             ' Sized as 26 minus the variable count. This relies on the checks above allowing only
             ' distinct capitals, or b would run past the end. For example, V = S,A gives 24 slots:
@@ -183,7 +183,7 @@ Public Class PARTII
             'store the unused alphabet.
 
             b = 0
-            Dim total_not_used_alphabet As Integer = 26
+            Dim total_not_used_alphabet As Integer = lower_letters.Length
             total_not_used_alphabet = total_not_used_alphabet - alphabet_list.Length
             total_not_used_alphabet = total_not_used_alphabet + alphabet_count
             ' For example, Σ = a,b,0 gives 26 - 3 + 1 = 24 slots, c to z.
